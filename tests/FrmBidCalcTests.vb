@@ -26,6 +26,23 @@ Public Class FrmBidCalcTests
     Return Frm
   End Function
 
+  ' Fee, shipping, other, objects, bid and pay limit, in the order that BtnDefaults_Click sets them.
+  Private Shared Sub SetValues(Frm As FrmBidCalc, ParamArray Values As Decimal())
+    Dim Controls = ValueControls(Frm)
+    For Index = 0 To Controls.Length - 1
+      Controls(Index).Value = Values(Index)
+    Next
+  End Sub
+
+  Private Shared Function ValueControls(Frm As FrmBidCalc) As NumericUpDown()
+    Return {Frm.NmrcupdwnFee, Frm.NmrcupdwnShipping, Frm.NmrcupdwnOther,
+            Frm.NmrcupdwnObjects, Frm.NmrcupdwnBidB2P, Frm.NmrcupdwnPayLimitP2M}
+  End Function
+
+  Private Shared Function ValuesOf(Frm As FrmBidCalc) As Decimal()
+    Return ValueControls(Frm).Select(Function(Control) Control.Value).ToArray()
+  End Function
+
   <Fact>
   Public Sub Start_ShowsTitleAndSettingsWithBothResults()
     With My.MySettings.Default
@@ -45,11 +62,7 @@ Public Class FrmBidCalcTests
   <Fact>
   Public Sub BidToPay_AddsFeeShareShippingOtherAndSplitsOverObjects()
     Dim Frm = ShowFrmBidCalc()
-    Frm.NmrcupdwnFee.Value = 5
-    Frm.NmrcupdwnShipping.Value = 10
-    Frm.NmrcupdwnOther.Value = 0
-    Frm.NmrcupdwnObjects.Value = 3
-    Frm.NmrcupdwnBidB2P.Value = 50
+    SetValues(Frm, 5, 10, 0, 3, 50, 100)
 
     Assert.Equal("2.50", Frm.TxtbxFeeB2P.Text)
     Assert.Equal("10.00", Frm.TxtbxShippingB2P.Text)
@@ -61,11 +74,7 @@ Public Class FrmBidCalcTests
   <Fact>
   Public Sub PayLimitToMaxBid_FollowsPerObjectLimitThroughObjects()
     Dim Frm = ShowFrmBidCalc()
-    Frm.NmrcupdwnFee.Value = 9
-    Frm.NmrcupdwnShipping.Value = 9.75D
-    Frm.NmrcupdwnOther.Value = 3
-    Frm.NmrcupdwnObjects.Value = 1
-    Frm.NmrcupdwnPayLimitP2M.Value = 100
+    SetValues(Frm, 9, 9.75D, 3, 1, 100, 100)
 
     Assert.Equal("9.75", Frm.TxtbxShippingP2M.Text)
     Assert.Equal("7.20", Frm.TxtbxFeeP2M.Text)
@@ -86,18 +95,11 @@ Public Class FrmBidCalcTests
   <Fact>
   Public Sub Defaults_SetsTheSixValuesBackAndRecalculates()
     Dim Frm = ShowFrmBidCalc()
-    Frm.NmrcupdwnFee.Value = 20
-    Frm.NmrcupdwnShipping.Value = 1
-    Frm.NmrcupdwnOther.Value = 1
-    Frm.NmrcupdwnObjects.Value = 5
-    Frm.NmrcupdwnBidB2P.Value = 500
-    Frm.NmrcupdwnPayLimitP2M.Value = 700
+    SetValues(Frm, 20, 1, 1, 5, 500, 700)
 
     Frm.BtnDefaults.PerformClick()
 
-    Assert.Equal({9D, 9.75D, 3D, 1D, 100D, 100D},
-                 {Frm.NmrcupdwnFee.Value, Frm.NmrcupdwnShipping.Value, Frm.NmrcupdwnOther.Value,
-                  Frm.NmrcupdwnObjects.Value, Frm.NmrcupdwnBidB2P.Value, Frm.NmrcupdwnPayLimitP2M.Value})
+    Assert.Equal({9D, 9.75D, 3D, 1D, 100D, 100D}, ValuesOf(Frm))
     Assert.Equal("121.75", Frm.TxtbxPayB2P.Text)
     Assert.Equal("121.75", Frm.TxtbxPerObjectB2P.Text)
     Assert.Equal("80.05", Frm.TxtbxMaxBidP2M.Text)
@@ -106,20 +108,13 @@ Public Class FrmBidCalcTests
   <Fact>
   Public Sub Closing_KeepsTheValuesForTheNextWindow()
     Dim Frm = ShowFrmBidCalc()
-    Frm.NmrcupdwnFee.Value = 12
-    Frm.NmrcupdwnShipping.Value = 4.5D
-    Frm.NmrcupdwnOther.Value = 1
-    Frm.NmrcupdwnObjects.Value = 2
-    Frm.NmrcupdwnBidB2P.Value = 300
-    Frm.NmrcupdwnPayLimitP2M.Value = 250
+    SetValues(Frm, 12, 4.5D, 1, 2, 300, 250)
     Frm.Close()
     ' The application framework saves My.Settings on exit only with this set.
     Assert.True(Global.BidCalc.My.MyProject.Application.SaveMySettingsOnExit)
 
     Dim Again = ShowFrmBidCalc()
-    Assert.Equal({12D, 4.5D, 1D, 2D, 300D, 250D},
-                 {Again.NmrcupdwnFee.Value, Again.NmrcupdwnShipping.Value, Again.NmrcupdwnOther.Value,
-                  Again.NmrcupdwnObjects.Value, Again.NmrcupdwnBidB2P.Value, Again.NmrcupdwnPayLimitP2M.Value})
+    Assert.Equal({12D, 4.5D, 1D, 2D, 300D, 250D}, ValuesOf(Again))
     Assert.Equal("341.50", Again.TxtbxPayB2P.Text)
   End Sub
 
