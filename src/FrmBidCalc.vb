@@ -10,7 +10,7 @@ Public Class FrmBidCalc
     Dim PerObject As Decimal
 
     ' A zero count leaves PerObject at 0 instead of dividing.
-    If NmrcupdwnObjects.Value Then PerObject = TotalValue / NmrcupdwnObjects.Value
+    If NmrcupdwnObjects.Value <> 0 Then PerObject = TotalValue / NmrcupdwnObjects.Value
 
     TxtbxFeeB2P.Text = Math.Round(FeeValue, 2).ToString("N2")
     TxtbxShippingB2P.Text = NmrcupdwnShipping.Value.ToString("N2")
