@@ -22,13 +22,13 @@ Public Class FrmBidCalc
 
   Private Sub CalcMaxBid()
 
-    Dim Minus As Decimal = NmrcupdwnPayLimitP2M.Value - NmrcupdwnShipping.Value - NmrcupdwnOther.Value
+    Dim Remaining As Decimal = NmrcupdwnPayLimitP2M.Value - NmrcupdwnShipping.Value - NmrcupdwnOther.Value
 
     ' What remains equals bid × (100 + fee) / 100, so the fee share is remaining / (100 + fee) ×
     ' fee. Example: 100 − 9.75 − 3 = 87.25; 87.25 / 109 × 9 = 7.20, max bid 80.05.
-    Dim FeeValue As Decimal = Minus / (100 + NmrcupdwnFee.Value) * NmrcupdwnFee.Value
+    Dim FeeValue As Decimal = Remaining / (100 + NmrcupdwnFee.Value) * NmrcupdwnFee.Value
 
-    Dim MaxBid As Decimal = Math.Round(Minus - FeeValue, 2)
+    Dim MaxBid As Decimal = Math.Round(Remaining - FeeValue, 2)
 
     TxtbxShippingP2M.Text = NmrcupdwnShipping.Value.ToString("N2")
     TxtbxFeeP2M.Text = Math.Round(FeeValue, 2).ToString("N2")
